@@ -90,7 +90,7 @@ Public Class Form1Tests
                      Query("SELECT [Order ID] || ' ' || [Customer ID] || ' ' || [Employee ID] || ' ' || [Ship Name] || ' ' || Freight || ' ' || date([Order Date]) FROM Orders WHERE [Order ID] > 10251"))
         Type(form.Ship_CityTextBox, "México D.F.")
         form.OrdersBindingNavigatorSaveItem.PerformClick()
-        Assert.Equal("5 México D.F.", Query("SELECT count(*) || ' ' || max([Ship City]) FROM Orders WHERE [Order ID] = 10252 OR [Order ID] < 10252"))
+        Assert.Equal("5 México D.F.", Query("SELECT count(*) || ' ' || (SELECT [Ship City] FROM Orders WHERE [Order ID] = 10252) FROM Orders"))
         form.BindingNavigatorMovePreviousItem.PerformClick()
         form.BindingNavigatorMoveNextItem.PerformClick()
         Assert.Equal("10252", form.Order_IDLabel1.Text)
